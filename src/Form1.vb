@@ -23,7 +23,7 @@ Public Class Form1
 
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
 
-        Dim Mypath As String = IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().GetName.CodeBase)
+        Dim Mypath As String = IO.Path.GetDirectoryName(New Uri(System.Reflection.Assembly.GetExecutingAssembly().GetName.CodeBase).LocalPath)
         Dim filename As String
 
         ' Matching is exact and case-sensitive, so typed text other than the three item names
