@@ -27,7 +27,7 @@ Public Class Form1
         Dim filename As String
 
         ' Matching is exact and case-sensitive, so typed text other than the three item names
-        ' selects no file.
+        ' selects no file, and nothing plays.
         If ComboBox1.Text = "Vomit" Then
             filename = "vomit.wav"
         Else
@@ -43,6 +43,8 @@ Public Class Form1
             filename = "fart.wav"
         Else
         End If
+
+        If filename Is Nothing Then Exit Sub
 
         Dim myPlayer As New SoundPlayer(Mypath + "\" + filename)
 

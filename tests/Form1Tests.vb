@@ -49,4 +49,14 @@ Public Class Form1Tests
         Assert.Equal(samples.Take(written.Length), written)
         Close()
     End Sub
+
+    <Fact>
+    Public Sub PlayButtonWithTextOfNoSoundPlaysNothing()
+        Show()
+        IO.File.Delete(Played)
+        CType(Controls("ComboBox1"), ComboBox).Text = "Sneeze"
+        ClickOn("PictureBox2")
+        Assert.False(IO.File.Exists(Played))
+        Close()
+    End Sub
 End Class
