@@ -30,18 +30,15 @@ Public Class Form1
         ' selects no file, and nothing plays.
         If ComboBox1.Text = "Vomit" Then
             filename = "vomit.wav"
-        Else
         End If
 
         If ComboBox1.Text = "Burp" Then
             ' The sound file must be named burb.wav, not burp.wav.
             filename = "burb.wav"
-        Else
         End If
 
         If ComboBox1.Text = "Fart" Then
             filename = "fart.wav"
-        Else
         End If
 
         If filename Is Nothing Then Exit Sub
